@@ -7,8 +7,8 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Text1_KeyPress(ByVal KeyAscii As Integer)
-
+    Private Sub Text1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
+        Dim KeyAscii As Integer = Asc(e.KeyChar)
 
         If KeyAscii <> 8 Then
             ' InStr returns 0 when the character is not in the list, so code 65 ("A") shows the
@@ -19,6 +19,15 @@ Public Class Form1
             End If
         Else
         End If
+        e.Handled = (KeyAscii = 0)
+    End Sub
+
+    Private Sub Add_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Add.Click
+        Text3.Text = Val(Text1.Text) + Val(Text2.Text)
+    End Sub
+
+    Private Sub Subtract_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Subtract.Click
+        Text3.Text = Val(Text1.Text) - Val(Text2.Text)
     End Sub
 
 End Class
