@@ -47,26 +47,15 @@ Public Class Form1Tests
         Assert.AreEqual(New String() {"error"}, boxes)
     End Sub
 
-    <Test>
-    Public Sub PlusPutsTheSumIntoText3()
+    <TestCase("Add", "9.5"), TestCase("Subtract", "4.5")>
+    Public Sub AButtonPutsItsResultFor7And2Point5IntoText3(ByVal button As String, ByVal expected As String)
         Dim f As New Form1()
         f.Show()
         f.Text1.Text = "7"
         f.Text2.Text = "2.5"
-        f.Add.PerformClick()
+        CType(f.Controls(button), Button).PerformClick()
         f.Close()
-        Assert.AreEqual("9.5", f.Text3.Text)
-    End Sub
-
-    <Test>
-    Public Sub MinusPutsTheDifferenceIntoText3()
-        Dim f As New Form1()
-        f.Show()
-        f.Text1.Text = "7"
-        f.Text2.Text = "2.5"
-        f.Subtract.PerformClick()
-        f.Close()
-        Assert.AreEqual("4.5", f.Text3.Text)
+        Assert.AreEqual(expected, f.Text3.Text)
     End Sub
 
 End Class
