@@ -17,7 +17,6 @@ Public Class Form1
                 MsgBox("error")
                 KeyAscii = 0
             End If
-        Else
         End If
         e.Handled = (KeyAscii = 0)
     End Sub
