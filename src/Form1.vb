@@ -10,7 +10,7 @@ Public Class Form1
     Private Sub Text1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
         Dim KeyAscii As Integer = Asc(e.KeyChar)
 
-        If KeyAscii <> 8 Then
+        If KeyAscii <> System.Windows.Forms.Keys.Back Then
             ' InStr returns 0 when the character is not in the list, so code 65 ("A") shows the
             ' message, while 53 ("5") does not.
             If InStr("0123456789.", Chr(KeyAscii)) = 0 Then
