@@ -1,5 +1,3 @@
-' Form1's code-behind has an empty Load handler and a routine that checks a character code against
-' a list of allowed characters.
 Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
